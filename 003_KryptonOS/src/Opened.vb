@@ -1,0 +1,2 @@
+Public Class Opened
+End Class

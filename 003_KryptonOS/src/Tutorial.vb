@@ -1,0 +1,2 @@
+Public Class Tutorial
+End Class

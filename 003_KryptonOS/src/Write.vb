@@ -1,0 +1,2 @@
+Public Class Write
+End Class
