@@ -40,7 +40,7 @@ Partial Class Login
         Me.KButton1.BackColor = System.Drawing.Color.White
         Me.KButton1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.KButton1.ForeColor = System.Drawing.Color.White
-        Me.KButton1.Location = New System.Drawing.Point(213, 65)
+        Me.KButton1.Location = New System.Drawing.Point(213, 75)
         Me.KButton1.Name = "KButton1"
         Me.KButton1.Size = New System.Drawing.Size(75, 23)
         Me.KButton1.TabIndex = 1
@@ -51,7 +51,7 @@ Partial Class Login
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(300, 100)
+        Me.ClientSize = New System.Drawing.Size(300, 120)
         Me.ControlBox = False
         Me.Controls.Add(Me.KButton1)
         Me.Controls.Add(Me.Label1)
