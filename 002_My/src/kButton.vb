@@ -27,11 +27,12 @@ Namespace kButton
             Dim r As Image = My.Resources.ResourceManager.GetObject("r" & state)
             Dim o As Image = My.Resources.ResourceManager.GetObject("o" & state)
             Dim u As Image = My.Resources.ResourceManager.GetObject("u" & state)
+            Dim back As Image = My.Resources.ResourceManager.GetObject("back" & state)
             Dim g As Graphics = e.Graphics
             ' Stretched parts keep their edges sharp instead of blending into the background.
             g.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
             g.PixelOffsetMode = Drawing2D.PixelOffsetMode.Half
-            g.DrawImage(My.Resources.ResourceManager.GetObject("back" & state), l.Width, o.Height, Width - l.Width - r.Width, Height - o.Height - u.Height)
+            g.DrawImage(back, l.Width, o.Height, Width - l.Width - r.Width, Height - o.Height - u.Height)
             g.DrawImage(o, lo.Width, 0, Width - lo.Width - ro.Width, o.Height)
             g.DrawImage(u, lu.Width, Height - u.Height, Width - lu.Width - ru.Width, u.Height)
             g.DrawImage(l, 0, lo.Height, l.Width, Height - lo.Height - lu.Height)
@@ -41,6 +42,10 @@ Namespace kButton
             g.DrawImage(lu, 0, Height - lu.Height, lu.Width, lu.Height)
             g.DrawImage(ru, Width - ru.Width, Height - ru.Height, ru.Width, ru.Height)
             TextRenderer.DrawText(g, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            ' Each lookup gives a new bitmap.
+            For Each part As Image In {back, lo, ro, lu, ru, l, r, o, u}
+                part.Dispose()
+            Next
             MyBase.OnPaint(e)
         End Sub
 
