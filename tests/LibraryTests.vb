@@ -86,10 +86,9 @@ Public Class LibraryTests
                    Assert.NotEqual(blank.GetPixel(centre.X, centre.Y).ToArgb() + blank.GetPixel(centre.X - 8, centre.Y).ToArgb(),
                                    plain.GetPixel(centre.X, centre.Y).ToArgb() + plain.GetPixel(centre.X - 8, centre.Y).ToArgb())
                    ' A press and release, as the mouse sends them, clicks: Dismiss closes NotFound.
-                   Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                    Dim at = New IntPtr(10 << 16 Or 10)
-                   wndProc.Invoke(k, {Message.Create(k.Handle, &H201, New IntPtr(1), at)})
-                   wndProc.Invoke(k, {Message.Create(k.Handle, &H202, IntPtr.Zero, at)})
+                   Send(k, &H201, New IntPtr(1), at)
+                   Send(k, &H202, IntPtr.Zero, at)
                    Assert.False(Forms.NotFound.Visible)
                End Sub)
     End Sub

@@ -21,17 +21,17 @@ Friend Module UI
 
     Sub Run(ByVal body As Action)
         Dim failure As Exception = Nothing
-        Using done As New ManualResetEventSlim()
-            work.Add(Sub()
-                         Try
-                             body()
-                         Catch ex As Exception
-                             failure = ex
-                         End Try
-                         done.Set()
-                     End Sub)
-            If Not done.Wait(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The forms' thread is still busy, e.g. in a dialog that did not close.")
-        End Using
+        ' Not disposed: after a time-out the forms' thread may still set it.
+        Dim done As New ManualResetEventSlim()
+        work.Add(Sub()
+                     Try
+                         body()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The forms' thread is still busy, e.g. in a dialog that did not close.")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -40,11 +40,15 @@ Friend Module UI
         target.GetType().GetMethod("On" & name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 
+    ''' <summary>Hands a control a window message, as the system does for input.</summary>
+    Sub Send(ByVal target As Control, ByVal msg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {Message.Create(target.Handle, msg, wParam, lParam)})
+    End Sub
+
     ''' <summary>Types text into a control as the keyboard's character messages do.</summary>
     Sub TypeInto(ByVal target As Control, ByVal text As String)
-        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         For Each c As Char In text
-            wndProc.Invoke(target, {Message.Create(target.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+            Send(target, &H102, New IntPtr(AscW(c)), IntPtr.Zero)
         Next
     End Sub
 
