@@ -80,8 +80,10 @@ Public Class DesktopTests
                        Assert.Equal("Status: Charging", d.Label2.Text)
                        Assert.Equal("Available: 85%", d.Label3.Text)
                        IO.File.WriteAllText(IO.Path.Combine(battery, "status"), "Discharging" & vbLf)
+                       IO.File.WriteAllText(IO.Path.Combine(battery, "capacity"), "60" & vbLf)
                        Raise(d.Timer1, "Tick", EventArgs.Empty)
                        Assert.Equal("Status: Not charging", d.Label2.Text)
+                       Assert.Equal("Available: 60%", d.Label3.Text)
                        ' An unknown line status leaves the last text.
                        IO.File.WriteAllText(IO.Path.Combine(battery, "status"), "Unknown" & vbLf)
                        Raise(d.Timer1, "Tick", EventArgs.Empty)

@@ -8,8 +8,7 @@ Public Class Desktop
 
     Public Sub New()
         psBattery = SystemInformation.PowerStatus
-        ' Read once here, so the tick handler shows this startup value; BatteryLifePercent is a 0
-        ' to 1 fraction.
+        ' BatteryLifePercent is a 0 to 1 fraction; the tick handler reads it again each second.
         perFull = psBattery.BatteryLifePercent
         InitializeComponent()
 
@@ -146,6 +145,7 @@ Public Class Desktop
         End If
 
         ' Example: a fraction of 0.85 shows "Available: 85%".
+        perFull = psBattery.BatteryLifePercent
         Label3.Text = "Available: " & perFull * 100 & "%"
     End Sub
 
