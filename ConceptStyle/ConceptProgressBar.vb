@@ -1,6 +1,6 @@
 Public Class ConceptProgressBar
     Private Index As Byte
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Zähler.Tick
+    Private Sub Zähler_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Zähler.Tick
         Index += 1
         ' Frames are resources named 1 to 30; Index starts at 0, so the first tick shows frame 1,
         ' and reaching 31 wraps back to 1.

@@ -230,7 +230,7 @@ Public Class Desktop
     ''' NotFound is one shared instance also set up by PictureBox5_Click, so every caller must set
     ''' both KButton1 and KButton2 and Label2 visibility.
     ''' </summary>
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles compat.Click
+    Private Sub compat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles compat.Click
 
         NotFound.KButton1.Visible = False
         NotFound.KButton2.Visible = True
