@@ -49,10 +49,6 @@ Public Class Desktop
         ' KryptonOS: Startup
         'Retrieves settings
         My.Settings.Reload()
-        My.Settings.Reload()
-        My.Settings.Reload()
-        My.Settings.Reload()
-        My.Settings.Reload()
 
 
         If My.Settings.WelcomeCheck = "no" Then
